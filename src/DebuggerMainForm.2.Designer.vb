@@ -1,0 +1,52 @@
+Partial Class DebuggerMainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents C64DebuggerPN As Panel
+    Friend WithEvents TopMenuStrip As MenuStrip
+    Friend WithEvents ToolStripContainer As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents ViewsToolStrip As ToolStrip
+    Friend WithEvents MainSplitContainer As SplitContainer
+    Friend WithEvents C64Fullscreen As ToolStripButton
+    Friend WithEvents MemMapBT As ToolStripButton
+    Friend WithEvents TogglesToolStrip As ToolStrip
+    Friend WithEvents ToolStripButton1 As ToolStripButton
+    Friend WithEvents ToolStripButton2 As ToolStripButton
+    Friend WithEvents ToolStripButton3 As ToolStripButton
+    Friend WithEvents ToolStripButton4 As ToolStripButton
+    Friend WithEvents ToolStripButton5 As ToolStripButton
+    Friend WithEvents ToolStripButton6 As ToolStripButton
+    Friend WithEvents ToolStripButton7 As ToolStripButton
+    Friend WithEvents ToolStripButton8 As ToolStripButton
+    Friend WithEvents ToolStripButton9 As ToolStripButton
+    Friend WithEvents ToolStripButton10 As ToolStripButton
+    Friend WithEvents ToolStripButton11 As ToolStripButton
+    Friend WithEvents ToolStripButton12 As ToolStripButton
+    Friend WithEvents AppConsoleToolStrip As ToolStrip
+    Friend WithEvents ToolStripButton13 As ToolStripButton
+    Friend WithEvents ToolStripButton14 As ToolStripButton
+    Friend WithEvents ToolStripButton15 As ToolStripButton
+    Friend WithEvents ToolStripButton16 As ToolStripButton
+    Friend WithEvents FileOpsToolbar As ToolStrip
+    Friend WithEvents ToolStripButton17 As ToolStripButton
+    Friend WithEvents ToolStripButton18 As ToolStripButton
+    Friend WithEvents ToolStripButton19 As ToolStripButton
+    Friend WithEvents ToolStripButton20 As ToolStripButton
+    Friend WithEvents ToolStripButton21 As ToolStripButton
+    Friend WithEvents ToolStripButton22 As ToolStripButton
+    Friend WithEvents MutedInd As ToolStripDropDownButton
+    Friend WithEvents ToolStripStatusLabel1 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As ToolStripStatusLabel
+    Friend WithEvents AutoLoadInd As ToolStripDropDownButton
+    Friend WithEvents ToolStripStatusLabel3 As ToolStripStatusLabel
+    Friend WithEvents ToolStripButton23 As ToolStripButton
+    Friend WithEvents ActionsToolStrip As ToolStrip
+    Friend WithEvents ToolStripButton24 As ToolStripButton
+    Friend WithEvents GUIToolStrip As ToolStrip
+    Friend WithEvents ToolsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripButton25 As ToolStripButton
+    Friend WithEvents ViewToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents IndicatorsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SetAutoLoadToFalseToolStripMenuItem As ToolStripMenuItem
+End Class
