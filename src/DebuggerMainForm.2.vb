@@ -185,7 +185,7 @@ Partial Public Class DebuggerMainForm
 
     Private Sub ToolStripButton63_Click(sender As Object, e As EventArgs) Handles ToolStripButton63.Click, ShowToolsetToolStripMenuItem.Click
         MainSplitContainer.Panel1Collapsed = Not MainSplitContainer.Panel1Collapsed
-        ShowWindow(C64Dproc.MainWindowHandle, 0)
+        If Not My.Settings.SuppressC64dAtStartup Then ShowWindow(C64Dproc.MainWindowHandle, 0)
         RefreshC64DebugWnd(False)
     End Sub
 

@@ -31,6 +31,106 @@ Partial Public Class DebuggerMainForm
     Friend WithEvents SnapshotNoCB As ToolStripComboBox
     Friend WithEvents DocsFavesCB As ToolStripComboBox
 
+    Private WithEvents updater As New stigzler.utility.Updater
+    Private GnosticeRegistered As Boolean
+    Private FirstDocLoaded As Boolean
+    Private FormNotShown As Boolean = True
+    Private Totd As List(Of String)
+    Private ToolstripLayoutIndex As Integer
+    Private VHDCurrent As Integer
+
+    ''' <summary>The program's open forms.</summary>
+    Private ReadOnly Property ProjForms As FormCollection
+        Get
+            Return Application.OpenForms
+        End Get
+    End Property
+
+    <DllImport("user32.dll")>
+    Private Shared Function SetParent(hWndChild As IntPtr, hWndNewParent As IntPtr) As Integer
+    End Function
+    <DllImport("user32.dll")>
+    Private Shared Function ShowWindow(hWnd As IntPtr, nCmdShow As Integer) As Boolean
+    End Function
+    <DllImport("user32.dll")>
+    Private Shared Function SetForegroundWindow(hWnd As IntPtr) As Boolean
+    End Function
+    <DllImport("user32.dll")>
+    Private Shared Function MapVirtualKey(uCode As UInteger, uMapType As UInteger) As UInteger
+    End Function
+    <DllImport("user32.dll")>
+    Private Shared Sub keybd_event(bVk As Byte, bScan As Byte, dwFlags As Integer, dwExtraInfo As Integer)
+    End Sub
+    <DllImport("user32.dll", SetLastError:=True)>
+    Private Shared Function SetWindowPos(hWnd As IntPtr, hWndInsertAfter As IntPtr, X As Integer, Y As Integer, cx As Integer, cy As Integer, uFlags As SetWindowPosFlags) As Boolean
+    End Function
+    <Flags>
+    Private Enum SetWindowPosFlags As UInteger
+        SWP_NOSIZE = &H1
+    End Enum
+
+    Public Sub New()
+        cdbf = Me
+        InitializeComponent()
+    End Sub
+
+    Private Sub DebuggerMainForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+        log = New stigzler.utility.logger.Log(My.Settings.LogLevel)
+        log.Log("Starting C64DebugGUI")
+        version = My.Application.Info.Version.ToString
+
+        'the app's own switches are not passed on to C64Debugger
+        Dim args As New List(Of String)
+        For Each arg As String In My.Application.CommandLineArgs
+            If arg = "?dm" Then
+                StopC64DebuggerMaximise = True
+            ElseIf arg = "?sm" Then
+                SafeModeStart = True
+            Else
+                args.Add(arg)
+            End If
+        Next
+        passedClArgs = String.Join(" ", args)
+
+        C64Dproc = New Process
+        ToolHwnds = New List(Of IntPtr)
+        VHDList = New List(Of String) From {My.Settings.VHDAssembly, My.Settings.VHDVicDisplay, My.Settings.VHDVicEditor, My.Settings.VHDMonitor,
+                                            My.Settings.VHDMemory, My.Settings.VHDData, My.Settings.VHDBreakpoints, My.Settings.VHDChips}
+        Totd = My.Resources.TipOfTheDay.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).ToList
+
+        DBFile = Application.StartupPath & "\db.xml"
+        If IO.File.Exists(DBFile) Then MainDb.ReadXml(DBFile)
+
+        Me.Size = My.Settings.WinSize
+        Me.Location = My.Settings.WinPos
+
+        If My.Settings.KillCBMDebugInstancesStartup Then KillCBM64Debugs()
+        UpdateExcal32()
+        SetupForm()
+        LoadC64DebuggerWindow()
+
+        RandomiseTip()
+        UptimeTM.Start()
+
+        If My.Settings.CheckUpdatesAtStart Then DoUpdate(False)
+    End Sub
+
+    Private Sub DebuggerMainForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        FormNotShown = False
+    End Sub
+
+    Private Sub DebuggerMainForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        My.Settings.Notes = NotesRTB.Text
+        ToolStripManager.SaveSettings(Me)
+        MainDb.WriteXml(DBFile)
+        My.Settings.Save()
+        log.Log("Closed")
+    End Sub
+
+    Private Sub UNSTICKCONTROLKEYToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UNSTICKCONTROLKEYToolStripMenuItem.Click
+        UnstickKey(VK_RCONTROL)
+    End Sub
+
     Private Sub UpdateExcal32()
 
         'updates excal32 to point to the excal32 in the app folder. This prevents exceptions being thrown when a tool is launched without security privs

@@ -17,6 +17,12 @@ Partial Public Class SettsHelp
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents StatusTextFG As System.Windows.Forms.PictureBox
 
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Private Sub SettsHelp_Shown(sender As Object, e As EventArgs)
         ' Until this runs, ValueChanged handlers that check FormNotShown ignore values set during
         ' loading.
