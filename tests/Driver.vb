@@ -70,8 +70,13 @@ Public Module Driver
         UiThread.Start()
         ready.Wait()
         Return Await(Function() Program IsNot Nothing, answers, Sub()
-                                                                    If cdbf IsNot Nothing AndAlso cdbf.Visible AndAlso cdbf.IsHandleCreated Then Program = cdbf
+                                                                    If cdbf IsNot Nothing AndAlso Not NotShownYet(cdbf) Then Program = cdbf
                                                                 End Sub)
+    End Function
+
+    ''' <summary>The main form's own flag: True until it is shown, after Load has finished.</summary>
+    Private Function NotShownYet(form As DebuggerMainForm) As Boolean
+        Return GetType(DebuggerMainForm).GetField("FormNotShown", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
     End Function
 
     ''' <summary>Closes the main window as its user does and waits for the program to end.</summary>
