@@ -592,6 +592,7 @@ Partial Public Class DebuggerMainForm
             DocsViewer.PageLayout.ScrollMode = Gnostice.Documents.Controls.WinForms.ScrollMode.Continuous
 
             UpdateDocViewer()
+            FirstDocLoaded = True
         End If
         PageNumbersUpdate()
     End Sub

@@ -124,7 +124,7 @@ Partial Public Class DebuggerMainForm
                 newrow("File") = DocsViewer.ActiveDocument.FileName
                 MainDb.Tables("DocsFaves").Rows.Add(newrow)
             End If
-            MsgBox(My.Resources.xDocsfaveAdded)
+            MsgBox(String.Format(My.Resources.xDocsfaveAdded, DocsFavesCB.Text))
             ResizeDocsFaveCB()
         End If
     End Sub
@@ -155,9 +155,10 @@ Partial Public Class DebuggerMainForm
             If MessageBox.Show("Are you sure you want to delete this favourite?" & vbCr & _
                                   "(This doesn't delete the file)", "Favourite already exists", _
                                   MessageBoxButtons.YesNoCancel) = Windows.Forms.DialogResult.Yes Then
+                Dim name As String = res(0)("Name")
                 MainDb.Tables("DocsFaves").Rows.Remove(res(0))
                 ResizeDocsFaveCB()
-                MsgBox(My.Resources.xDocsFaveDeleted)
+                MsgBox(String.Format(My.Resources.xDocsFaveDeleted, name))
             End If
         End If
 
