@@ -189,7 +189,7 @@ Partial Public Class DebuggerMainForm
         RefreshC64DebugWnd(False)
     End Sub
 
-    Private Sub ToolStripDropDownButton1_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripDropDownButton1_Click(sender As Object, e As EventArgs) Handles StatusDebug.Click
         ToolStripMove.Show()
     End Sub
 
