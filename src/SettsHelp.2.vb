@@ -8,7 +8,7 @@ Partial Public Class SettsHelp
     ''' <summary>
     ''' While True, the numeric-box handlers below return without saving anything.
     ''' </summary>
-    Dim FormNotShown As Boolean
+    Dim FormNotShown As Boolean = True
 
     Private Sub AdditionalCmdArgsTB_TextChanged(sender As Object, e As EventArgs) Handles AdditionalCmdArgsTB.TextChanged
         ' sender is late-bound, so this handler needs a control with a Text property. Surrounding
@@ -88,7 +88,7 @@ Partial Public Class SettsHelp
     End Sub
 
     Private Sub UseAltDomainChB_CheckedChanged(sender As Object, e As EventArgs) Handles UseAltDomainChB.CheckedChanged
-        My.Settings.FTPAltDomain = sender.checked
+        My.Settings.FTPuseAltDomain = sender.checked
     End Sub
 
     Private Sub MuteOnPauseChB_CheckedChanged(sender As Object, e As EventArgs) Handles MuteOnPauseChB.CheckedChanged

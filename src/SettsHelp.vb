@@ -23,13 +23,13 @@ Partial Public Class SettsHelp
         InitializeComponent()
     End Sub
 
-    Private Sub SettsHelp_Shown(sender As Object, e As EventArgs)
+    Private Sub SettsHelp_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Until this runs, ValueChanged handlers that check FormNotShown ignore values set during
         ' loading.
         FormNotShown = False
     End Sub
 
-    Private Sub SettsHelp_Load(sender As Object, e As EventArgs)
+    Private Sub SettsHelp_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' Position and size are restored before Initialise so the window opens where it was last
         ' closed.
@@ -186,7 +186,7 @@ Partial Public Class SettsHelp
     ''' Only the position and size are written here. The settings changed by other handlers are held
     ''' in memory until this Save or the one in Button1_Click runs.
     ''' </summary>
-    Private Sub SettsHelp_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub SettsHelp_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.SettsPos = Me.Location
         My.Settings.SettsSize = Me.Size
         My.Settings.Save()
