@@ -281,13 +281,22 @@ Namespace Gnostice.Documents.Controls.WinForms
             PageRotation = CType((PageRotation + 3) Mod 4, RotationAngle)
         End Sub
 
+        ''' <summary>A blank A4 sheet at 72 dpi, for pages that aren't images.</summary>
+        Private Shared ReadOnly Sheet As New Size(595, 842)
+
+        ''' <summary>The size of a page as shown before zoom, without drawing it.</summary>
+        Private Function PageSize(Number As Integer) As Size
+            Dim size As Size = If(ActiveDocument.Frames.Count >= Number, ActiveDocument.Frames(Number - 1).Size, Sheet)
+            Return If(PageRotation Mod 2 = 1, New Size(size.Height, size.Width), size)
+        End Function
+
         ''' <summary>The page as shown before zoom: the image frame, or a blank A4 sheet with its number.</summary>
         Private Function PageImage(Number As Integer) As Image
             Dim page As Image
             If ActiveDocument.Frames.Count >= Number Then
                 page = New Bitmap(ActiveDocument.Frames(Number - 1))
             Else
-                page = New Bitmap(595, 842)
+                page = New Bitmap(Sheet.Width, Sheet.Height)
                 Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(page)
                     g.Clear(Color.White)
                     g.DrawString("Page " & Number & " / " & PageCount, Font, Brushes.Black, 20, 20)
@@ -300,17 +309,16 @@ Namespace Gnostice.Documents.Controls.WinForms
         ''' <summary>The scale at which the page shows now, in percent.</summary>
         Private Function CurrentPercent() As Double
             If Not IsDocumentLoaded Then Return Zoom.ZoomPercent
-            Using page As Image = PageImage(CurrentPage)
-                Dim w As Double = Math.Max(1, Canvas.Width - 2 * BorderWidth) / page.Width
-                Dim h As Double = Math.Max(1, Canvas.Height - 2 * BorderWidth) / page.Height
-                Select Case Zoom.ZoomMode
-                    Case ZoomMode.ActualSize : Return 100
-                    Case ZoomMode.FitWidth : Return w * 100
-                    Case ZoomMode.FitHeight : Return h * 100
-                    Case ZoomMode.FitToPage, ZoomMode.FitPage, ZoomMode.BestFit : Return Math.Min(w, h) * 100
-                    Case Else : Return Zoom.ZoomPercent
-                End Select
-            End Using
+            Dim page As Size = PageSize(CurrentPage)
+            Dim w As Double = Math.Max(1, Canvas.Width - 2 * BorderWidth) / page.Width
+            Dim h As Double = Math.Max(1, Canvas.Height - 2 * BorderWidth) / page.Height
+            Select Case Zoom.ZoomMode
+                Case ZoomMode.ActualSize : Return 100
+                Case ZoomMode.FitWidth : Return w * 100
+                Case ZoomMode.FitHeight : Return h * 100
+                Case ZoomMode.FitToPage, ZoomMode.FitPage, ZoomMode.BestFit : Return Math.Min(w, h) * 100
+                Case Else : Return Zoom.ZoomPercent
+            End Select
         End Function
 
         Private Sub PaintPage(sender As Object, e As PaintEventArgs)
