@@ -60,7 +60,7 @@ Public Class DebuggerTests
         Dim mark = StdErrMark()
         Run(Sub()
                 Program.Size = New Size(800, 600)
-                GetType(Form).GetMethod("OnResizeEnd", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Program, {EventArgs.Empty})
+                Raise(Program, "OnResizeEnd", EventArgs.Empty)
             End Sub)
         Assert.Equal(New Size(800, 600), C64DebuggerGUI.My.MySettings.Default.WinSize)
         Assert.Contains(StdErrSince(mark), Function(l) l = "user32: ShowWindow((nil), 3)")

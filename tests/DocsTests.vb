@@ -65,7 +65,7 @@ Public Class DocsTests
         Dim box = [Get](Function() Program.DocsCurrent.TextBox)
         Dim press = Function(c As Char) [Get](Function()
                                                    Dim e As New KeyPressEventArgs(c)
-                                                   GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {e})
+                                                   Raise(box, "OnKeyPress", e)
                                                    Return e.Handled
                                                End Function)
         Assert.True(press("x"c))
@@ -73,7 +73,7 @@ Public Class DocsTests
         Assert.False(press(ChrW(8)))
         Run(Sub()
                 Program.DocsCurrent.Text = "7"
-                GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+                Raise(box, "OnLeave", EventArgs.Empty)
             End Sub)
         Assert.Equal("1", [Get](Function() Program.DocsCurrent.Text))
     End Sub

@@ -99,6 +99,16 @@ Public Module Driver
         Return texts
     End Function
 
+    ''' <summary>Raises an event of a control as Windows Forms does, through its protected On... method.</summary>
+    Public Sub Raise(target As Object, method As String, e As EventArgs)
+        target.GetType.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>The Name column of a table of the program's database.</summary>
+    Public Function Names(table As String) As List(Of Object)
+        Return [Get](Function() Program.MainDb.Tables(table).Rows.Cast(Of DataRow).Select(Function(r) r("Name")).ToList)
+    End Function
+
     Public Function [Get](Of T)(getter As Func(Of T)) As T
         Return Marshal.Invoke(getter)
     End Function

@@ -80,7 +80,7 @@ Public Class OptionsTests
     End Sub
 
     Private Sub ClickOn(control As Control, ParamArray answers As Object())
-        Run(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty}), answers)
+        Run(Sub() Raise(control, "OnClick", EventArgs.Empty), answers)
     End Sub
 
     <Fact>
@@ -126,7 +126,7 @@ Public Class OptionsTests
         Assert.Equal(3, [Get](Function() Program.ToolSelectCB.Items.Count))
         Run(Sub()
                 Dim browse = grid.Columns("tdgvFileBrowse").Index
-                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(browse, 2)})
+                Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(browse, 2))
             End Sub, tool)
         Assert.Equal(tool, [Get](Function() Program.MainDb.Tables("Tools").Rows(2)("File")))
 

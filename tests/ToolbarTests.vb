@@ -83,7 +83,7 @@ Public Class ToolbarTests
                                                          Program.SaveLayoutTSI.PerformClick()
                                                      End Sub, DialogResult.OK))
         Next
-        Assert.Equal({"L1", "L2", "L3"}, [Get](Function() Program.MainDb.Tables("Layout").Rows.Cast(Of DataRow).Select(Function(r) r("Name")).ToList))
+        Assert.Equal({"L1", "L2", "L3"}, Names("Layout"))
         Assert.Equal({"This layout already exists - are you sure you wish to overwrite it?"}, Run(Sub() Program.SaveLayoutTSI.PerformClick(), DialogResult.No))
         Assert.Equal({"This layout already exists - are you sure you wish to overwrite it?", "Layout updated"}, Run(Sub() Program.SaveLayoutTSI.PerformClick(), DialogResult.Yes, DialogResult.OK))
         Assert.Equal(3, [Get](Function() Program.MainDb.Tables("Layout").Rows.Count))
@@ -171,8 +171,7 @@ Public Class ToolbarTests
     <Fact>
     Public Sub TipsFromTheTimerTheNextTipButtonAndTheTipIcon()
         Dim tips = C64DebuggerGUI.My.Resources.TipOfTheDay.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
-        Dim tick = GetType(System.Windows.Forms.Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each show As Action In {Sub() tick.Invoke(Program.UptimeTM, {EventArgs.Empty}), Sub() Program.NextTipBT.PerformClick(), Sub() Program.UpdatePB.PerformClick()}
+        For Each show As Action In {Sub() Raise(Program.UptimeTM, "OnTick", EventArgs.Empty), Sub() Program.NextTipBT.PerformClick(), Sub() Program.UpdatePB.PerformClick()}
             Run(Sub() Program.StatusTip.Text = "")
             Run(show)
             Assert.Contains([Get](Function() Program.StatusTip.Text), tips)
