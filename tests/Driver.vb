@@ -44,12 +44,13 @@ Public Module Driver
         Return If(File.Exists(LogFile), File.ReadAllText(LogFile), "")
     End Function
 
-    ''' <summary>A fresh start: default settings, no database, no log, then the program.</summary>
+    ''' <summary>A first start: no saved settings, no database, no log, then the program.</summary>
     Public Function StartFresh(Optional args As String() = Nothing, Optional settings As Action = Nothing, Optional answers As Object() = Nothing) As List(Of String)
-        Dim settingsNow = C64DebuggerGUI.My.MySettings.Default
-        For Each setting As Configuration.SettingsProperty In settingsNow.Properties
-            settingsNow(setting.Name) = New Configuration.SettingsPropertyValue(setting) With {.SerializedValue = setting.DefaultValue}.PropertyValue
+        ' Mono keeps the settings in LocalApplicationData\<company>\<domain name>_<evidence>\user.config.
+        For Each saved In Directory.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), AppDomain.CurrentDomain.FriendlyName & "_*", SearchOption.AllDirectories)
+            Directory.Delete(saved, True)
         Next
+        C64DebuggerGUI.My.MySettings.Default.Reload()
         settings?.Invoke()
         File.Delete(Path.Combine(Folder, "db.xml"))
         File.Delete(LogFile)

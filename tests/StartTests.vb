@@ -75,6 +75,7 @@ Public Class StartTests
                 Raise(Program, "OnResizeEnd", EventArgs.Empty)
             End Sub, DialogResult.OK)
         Close()
+        C64DebuggerGUI.My.MySettings.Default.Reload()
         Start()
         Assert.Equal("remember this", [Get](Function() Program.NotesRTB.Text))
         Assert.Contains("Mine", Names("Tools"))
