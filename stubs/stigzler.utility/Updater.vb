@@ -42,9 +42,11 @@ Namespace stigzler.utility
 
         ''' <summary>
         ''' 0: updated; 1: up to date; 2: the server's token is not ours; 3: the user declined.
-        ''' Network and file errors are logged and thrown.
+        ''' Network and file errors are logged and thrown. The running program is the one that calls.
         ''' </summary>
+        <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
         Public Function Update() As Integer
+            Dim localVersion As Version = Reflection.Assembly.GetCallingAssembly().GetName().Version
             Try
                 Report(1, LogEventType.Information, "Reading " & RemoteConfigUri)
                 Dim config As New XmlDocument
@@ -57,7 +59,6 @@ Namespace stigzler.utility
                     Return 2
                 End If
                 Dim remoteVersion As New Version(config.SelectSingleNode("//Version").InnerText)
-                Dim localVersion As Version = Reflection.Assembly.GetEntryAssembly().GetName().Version
                 Report(2, LogEventType.Information, "Running version " & localVersion.ToString & ", offered version " & remoteVersion.ToString)
                 If remoteVersion <= localVersion Then
                     Report(1, LogEventType.Information, "Up to date")
