@@ -12,7 +12,8 @@ rm -rf run && mkdir run && cp -r site ftp run/
 grep -q ' updates.example$' /etc/hosts || echo '127.0.0.1 updates.example' >> /etc/hosts
 openssl req -x509 -newkey rsa:2048 -nodes -days 30 -subj /CN=updates.example \
   -addext subjectAltName=DNS:updates.example -keyout run/key.pem -out run/cert.pem 2>/dev/null
-cert-sync --user run/cert.pem >/dev/null
+# Twice: replacing an older certificate of the same name, the first pass can drop the new one too.
+cert-sync --user run/cert.pem >/dev/null && cert-sync --user run/cert.pem >/dev/null
 
 (cd run/site && exec openssl s_server -quiet -WWW -accept 127.0.0.1:443 -cert ../cert.pem -key ../key.pem) >run/https.log 2>&1 &
 echo $! >run/pids
