@@ -287,10 +287,10 @@ Partial Public Class SettsHelp
     Private Sub ToolsDelBT_Click(sender As Object, e As EventArgs) Handles ToolsDelBT.Click
 
         ' The Excal32 and BinCalc rows can never be deleted. Only the row of the first selected
-        ' cell is removed, and removing the grid row also removes its bound DataRow.
+        ' cell is removed, through the binding source, so that its bound DataRow goes too.
         If Not (ToolsDGV.Rows.Count < 1 Or ToolsDGV.SelectedCells.Count < 1) AndAlso ToolsDGV.Rows(ToolsDGV.SelectedCells(0).RowIndex).Cells("tdgvName").Value <> "Excal32" AndAlso ToolsDGV.Rows(ToolsDGV.SelectedCells(0).RowIndex).Cells("tdgvName").Value <> "BinCalc" Then
 
-            ToolsDGV.Rows.RemoveAt(ToolsDGV.SelectedCells(0).RowIndex)
+            ToolsBindingSource.RemoveAt(ToolsDGV.SelectedCells(0).RowIndex)
 
         End If
 

@@ -144,6 +144,8 @@ Public Class OptionsTests
                 Options.ToolsDelBT.PerformClick()
             End Sub)
         Assert.Equal({"Excal32", "BinCalc"}, [Get](Function() grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("tdgvName").Value).ToList))
+        Assert.Equal({"Excal32", "BinCalc"}, Names("Tools"))
+        Assert.Equal(2, [Get](Function() Program.ToolSelectCB.Items.Count))
     End Sub
 
     <Fact>
