@@ -47,7 +47,8 @@ Public Module Driver
     ''' <summary>A first start: no saved settings, no database, no log, then the program.</summary>
     Public Function StartFresh(Optional args As String() = Nothing, Optional settings As Action = Nothing, Optional answers As Object() = Nothing) As List(Of String)
         ' Mono keeps the settings in LocalApplicationData\<company>\<domain name>_<evidence>\user.config.
-        For Each saved In Directory.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), AppDomain.CurrentDomain.FriendlyName & "_*", SearchOption.AllDirectories)
+        Dim companies = Directory.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
+        For Each saved In companies.SelectMany(Function(company) Directory.GetDirectories(company, AppDomain.CurrentDomain.FriendlyName & "_*"))
             Directory.Delete(saved, True)
         Next
         C64DebuggerGUI.My.MySettings.Default.Reload()

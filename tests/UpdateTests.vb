@@ -118,8 +118,9 @@ Public Class UpdateTests
         Do Until Text.RegularExpressions.Regex.Matches(File.ReadAllText(log), "Starting C64DebugGUI").Count = 2 OrElse Now > deadline
             Thread.Sleep(200)
         Loop
-        Assert.Contains("UseAltFTDomain: True", File.ReadAllText(log))
-        Assert.Matches("UPDATER: Information \| Updated to version 1\.1\.0\.0(.|\n)*Closed(.|\n)*Starting C64DebugGUI", File.ReadAllText(log))
+        Dim logged = File.ReadAllText(log)
+        Assert.Contains("UseAltFTDomain: True", logged)
+        Assert.Matches("UPDATER: Information \| Updated to version 1\.1\.0\.0(.|\n)*Closed(.|\n)*Starting C64DebugGUI", logged)
     End Sub
 
     ''' <summary>The visible windows with this title.</summary>
