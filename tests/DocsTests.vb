@@ -121,7 +121,8 @@ Public Class DocsTests
         Open(Pdf)
         File.Delete(LogFile)
         Run(Sub() Program.DocsOpenInDefalutBT.PerformClick())
-        Assert.DoesNotContain("Object reference not set", LogText())
+        Assert.Equal({Pdf}, Browsed(1))
+        Assert.DoesNotContain("whilst launching", LogText())
     End Sub
 
     <Fact>

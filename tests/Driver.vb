@@ -15,6 +15,7 @@ Public Module Driver
     Public ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
     Public ReadOnly LogFile As String = Path.Combine(Folder, "Program.LOG")
     Public ReadOnly StdErrFile As String = Path.Combine(Folder, "stderr.log")
+    Public ReadOnly BrowsedFile As String = Path.Combine(Folder, "browsed.txt")
 
     <DllImport("libc", EntryPoint:="open")>
     Private Function c_open(path As String, flags As Integer, mode As Integer) As Integer
@@ -23,10 +24,25 @@ Public Module Driver
     Private Function c_dup2(oldfd As Integer, newfd As Integer) As Integer
     End Function
 
-    ''' <summary>The user32 stand-in writes to stderr: from here on that goes to StdErrFile.</summary>
+    ''' <summary>
+    ''' The user32 stand-in writes to stderr: from here on that goes to StdErrFile. The default
+    ''' browser, to which xdg-open hands addresses and files it has no other handler for, writes
+    ''' each name it is given as a line of BrowsedFile.
+    ''' </summary>
     Sub New()
         c_dup2(c_open(StdErrFile, &H441, &H1A4), 2) ' O_WRONLY|O_CREAT|O_APPEND, 0644
+        File.WriteAllText(Path.Combine(Folder, "browser.sh"), "echo ""$1"" >> """ & BrowsedFile & """" & vbLf)
+        Environment.SetEnvironmentVariable("BROWSER", "sh " & Path.Combine(Folder, "browser.sh"))
     End Sub
+
+    ''' <summary>The names the default browser was given since the start, once there are count of them.</summary>
+    Public Function Browsed(count As Integer) As String()
+        Dim deadline = Now.AddSeconds(20)
+        Do Until File.Exists(BrowsedFile) AndAlso File.ReadAllLines(BrowsedFile).Length >= count OrElse Now > deadline
+            Thread.Sleep(100)
+        Loop
+        Return If(File.Exists(BrowsedFile), File.ReadAllLines(BrowsedFile), {})
+    End Function
 
     ''' <summary>Stderr lines written since the call that returned mark.</summary>
     Public Function StdErrSince(mark As Long) As List(Of String)
@@ -55,6 +71,7 @@ Public Module Driver
         settings?.Invoke()
         File.Delete(Path.Combine(Folder, "db.xml"))
         File.Delete(LogFile)
+        File.Delete(BrowsedFile)
         Return Start(args, answers)
     End Function
 

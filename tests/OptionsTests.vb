@@ -176,23 +176,22 @@ Public Class OptionsTests
     End Sub
 
     ''' <summary>
-    ''' "Open in browser" hands the address to the shell, which Mono refuses here (see README); else
-    ''' the embedded browser takes it, and the homepage always goes to the shell.
+    ''' "Open in browser" hands the address to the default browser, and the website always goes
+    ''' there; else the embedded browser takes it. The program keeps running.
     ''' </summary>
     <Fact>
     Public Sub LinksOpenInTheDefaultBrowserOrTheEmbeddedOne()
         OpenOptions(Function() Program.HelpPagesToolStripMenuItem)
-        Dim links = [Get](Function() {Options.Button3, Options.Button4, Options.Button5, Options.Button7})
-        Run(Sub() Options.OpenInBrowserChB.Checked = True)
-        For Each link In links
-            Dim failure = Record.Exception(Sub() Run(Sub() link.PerformClick()))
-            Assert.IsType(Of ComponentModel.Win32Exception)(failure?.InnerException)
-        Next
         Run(Sub() Options.OpenInBrowserChB.Checked = False)
-        For Each link In links
+        For Each link In [Get](Function() {Options.Button3, Options.Button4, Options.Button5, Options.Button7})
             Run(Sub() link.PerformClick())
         Next
-        Assert.IsType(Of ComponentModel.Win32Exception)(Record.Exception(Sub() Run(Sub() Options.Button6.PerformClick()))?.InnerException)
+        Run(Sub() Options.Button6.PerformClick())
+        Assert.Equal({"https://homepage.example/"}, Browsed(1))
+        Run(Sub() Options.OpenInBrowserChB.Checked = True)
+        Run(Sub() Options.Button4.PerformClick())
+        Assert.Equal({"https://homepage.example/", "http://project-site.example/forums/index.php?board=15"}, Browsed(2))
+        Assert.True([Get](Function() Options.Visible AndAlso Program.Visible))
     End Sub
 
 End Class
