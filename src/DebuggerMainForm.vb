@@ -109,6 +109,7 @@ Partial Public Class DebuggerMainForm
         SetupForm()
         LoadC64DebuggerWindow()
 
+        Randomize()
         RandomiseTip()
         UptimeTM.Start()
 

@@ -168,9 +168,19 @@ Public Class ToolbarTests
         Assert.True([Get](Function() Program.GetAllControls(Program).OfType(Of ToolStrip).Any(Function(t) t.Location = Point.Empty)))
     End Sub
 
+    ''' <summary>The first tip is drawn at random: a few starts show more than one of them.</summary>
     <Fact>
-    Public Sub TipsFromTheTimerTheNextTipButtonAndTheTipIcon()
+    Public Sub TipsAtStartFromTheTimerTheNextTipButtonAndTheTipIcon()
         Dim tips = C64DebuggerGUI.My.Resources.TipOfTheDay.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim firstTips As New HashSet(Of String) From {[Get](Function() Program.StatusTip.Text)}
+        For tries = 1 To 8
+            If firstTips.Count > 1 Then Exit For
+            Close()
+            Start()
+            firstTips.Add([Get](Function() Program.StatusTip.Text))
+        Next
+        Assert.True(firstTips.Count > 1, "every start showed " & firstTips.First)
+        Assert.Subset(New HashSet(Of String)(tips), firstTips)
         For Each show As Action In {Sub() Raise(Program.UptimeTM, "OnTick", EventArgs.Empty), Sub() Program.NextTipBT.PerformClick(), Sub() Program.UpdatePB.PerformClick()}
             Run(Sub() Program.StatusTip.Text = "")
             Run(show)
