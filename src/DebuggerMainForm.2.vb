@@ -21,10 +21,10 @@ Partial Public Class DebuggerMainForm
         DocsFavesCB.ForeColor = My.Settings.ColMainTextFG
 
         Dim allcontrols As New List(Of Control)
-        allcontrols = GetAllControls(Me).OfType(Of Control).ToList()
 
 
         For Each FormItem As Form In Me.ProjForms
+            allcontrols = GetAllControls(FormItem).OfType(Of Control).ToList()
             FormItem.ForeColor = My.Settings.ColMainTextFG
             FormItem.BackColor = My.Settings.ColMainBG
             For Each ctrl As Control In allcontrols
@@ -185,7 +185,7 @@ Partial Public Class DebuggerMainForm
 
     Private Sub ToolStripButton63_Click(sender As Object, e As EventArgs) Handles ToolStripButton63.Click, ShowToolsetToolStripMenuItem.Click
         MainSplitContainer.Panel1Collapsed = Not MainSplitContainer.Panel1Collapsed
-        If Not My.Settings.SuppressC64dAtStartup Then ShowWindow(C64Dproc.MainWindowHandle, 0)
+        If Not My.Settings.SuppressC64dAtStartup AndAlso C64DLaunched Then ShowWindow(C64Dproc.MainWindowHandle, 0)
         RefreshC64DebugWnd(False)
     End Sub
 

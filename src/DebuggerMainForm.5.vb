@@ -97,13 +97,17 @@ Partial Public Class DebuggerMainForm
                 ' The line starts 3 pixels in from the left and runs to the right edge.
                 Dim startX As Integer = r.Left + 3
                 Dim endX As Integer = r.Right
-                e.Graphics.DrawLine(New Pen(p), startX, y, endX, y)
+                Using pen As New Pen(p)
+                    e.Graphics.DrawLine(pen, startX, y, endX, y)
+                End Using
             Else
                 ' This fallback draws with the base professional renderer's own colours, not the
                 ' My.Settings colours.
                 MyBase.OnRenderSeparator(e)
 
             End If
+            b.Dispose()
+            p.Dispose()
 
         End Sub
 

@@ -14,6 +14,7 @@ Partial Public Class DebuggerMainForm
     Private Const VK_RCONTROL = &HA3
     Private Const VK_LALT = &H12
     Private C64Dproc As Process
+    Private C64DLaunched As Boolean
     Private ToolHwnds As List(Of IntPtr)
     Public passedClArgs As String
     Private LastWindowState As FormWindowState
@@ -299,9 +300,9 @@ Partial Public Class DebuggerMainForm
 
     End Sub
     Private Function ConvertTextToRTF(RTFtext As String) As String
-        Dim dataObj As New DataObject()
-        dataObj.SetData(DataFormats.Rtf, RTFtext)
-        Return dataObj.GetData(DataFormats.Rtf)
+        Using rtb As New RichTextBox With {.Text = RTFtext}
+            Return rtb.Rtf
+        End Using
     End Function
     Private Sub LoadC64DebuggerWindow()
 
@@ -349,6 +350,7 @@ Partial Public Class DebuggerMainForm
                 ' Catch logs the failure and the debugger is never embedded.
                 .StartInfo = PSI
                 .Start()
+                C64DLaunched = True
                 log.Log("Process Started", 2)
                 .WaitForInputIdle()
                 log.Log("Wait for input idle finished", 2)
@@ -552,9 +554,9 @@ Partial Public Class DebuggerMainForm
     Private Sub ModiferAndKey(VK_Code As Integer, Optional VK_MOD1 As Integer = 0, Optional VK_MOD2 As Integer = 0, Optional Refocus As Boolean = True)
 
         ' keybd_event feeds whatever window is in the foreground, so the debugger has to be
-        ' brought forward before any key is sent. If C64Dproc has no main window, the keys go to
-        ' whichever window is in front.
-        SetForegroundWindow(C64Dproc.MainWindowHandle)
+        ' brought forward before any key is sent. If C64Dproc has no main window or was never
+        ' launched, the keys go to whichever window is in front.
+        If C64DLaunched Then SetForegroundWindow(C64Dproc.MainWindowHandle)
         wait(My.Settings.KeyDownWait)
 
         Dim MAP_VCode As Integer = MapVirtualKey(VK_Code, 0)
@@ -654,11 +656,12 @@ Partial Public Class DebuggerMainForm
     End Sub
     Private Sub RefreshC64DebugWnd(Optional AlsoHidePriorToMaximise As Boolean = False)
 
-        If Not My.Settings.SuppressC64dAtStartup Then
+        If Not My.Settings.SuppressC64dAtStartup AndAlso C64DLaunched Then
 
             If AlsoHidePriorToMaximise Then
                 ' Code 0 hides the window and 3 maximises it. Both calls need C64Dproc to have
-                ' been started, which is skipped when the debugger is suppressed at startup.
+                ' been started, which is skipped when the debugger is suppressed at startup, missing
+                ' or fails to launch.
                 ShowWindow(C64Dproc.MainWindowHandle, 0)
             End If
 
@@ -670,7 +673,7 @@ Partial Public Class DebuggerMainForm
     End Sub
     Private Sub c64debuggerform_ResizeBegin(sender As Object, e As EventArgs) Handles Me.ResizeBegin
 
-        If Not My.Settings.SuppressC64dAtStartup Then
+        If Not My.Settings.SuppressC64dAtStartup AndAlso C64DLaunched Then
             ' The debugger stays hidden for the whole drag and is maximised again in ResizeEnd.
             ShowWindow(C64Dproc.MainWindowHandle, 0)
         End If
@@ -749,7 +752,7 @@ Partial Public Class DebuggerMainForm
                         Next
                     Next
                 End If
-                ctrlC.BackColor = Color.Green
+                ctrlC.BackColor = backgrd
             Next
 
         End With

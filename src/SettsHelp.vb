@@ -164,15 +164,14 @@ Partial Public Class SettsHelp
         My.Settings.ToolStripBGColor = GetColorChangeControl(sender)
     End Sub
     Private Function GetColorChangeControl(sender As Control) As Color
-        ' Cancelling the dialog does not keep the previous colour: both the swatch and the
-        ' returned value become SystemColors.Control, so the caller stores that.
+        ' Cancelling the dialog keeps the previous colour: the swatch is left as it is and its
+        ' colour is returned, so the caller stores that again.
         ColorDialog.Color = sender.BackColor
         If ColorDialog.ShowDialog() = DialogResult.OK Then
             sender.BackColor = ColorDialog.Color
             Return ColorDialog.Color
         Else
-            sender.BackColor = SystemColors.Control
-            Return SystemColors.Control
+            Return sender.BackColor
         End If
     End Function
     Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click

@@ -10,9 +10,9 @@ Public Class ToolStripMove
         For Each ct In cts
             ' Every ToolStrip whose Name matches is moved, and no match moves nothing.
             If ct.Name = NameTB.Text Then
-                ' The text boxes are converted to Integer implicitly, so empty or non-numeric text
-                ' throws.
-                ct.Location = New Point(XTextBox.Text, YTextBox.Text)
+                ' Val reads the number each text box starts with, so empty or non-numeric text
+                ' counts as 0.
+                ct.Location = New Point(Val(XTextBox.Text), Val(YTextBox.Text))
             End If
         Next
 
@@ -57,13 +57,19 @@ Public Class ToolStripMove
                 lastParentLocation = ct.Parent.Location.ToString
             Else
                 ' Each toolstrip after the first in a group goes to 0,0. The first one is moved
-                ' only when the next group starts.
+                ' only when the next group starts, or after the loop for the last group.
                 ct.Location = New Point(0, 0)
-                ct.Parent.ResumeLayout()
             End If
+            ct.Parent.ResumeLayout()
 
         Next
+        For Each ict In cts.Where(Function(t) t.Name = lastParentName)
+            ict.Location = New Point(0, 0)
+        Next
 
+        For Each tsp In tsps
+            tsp.ResumeLayout()
+        Next
         cdbf.ResumeLayout()
     End Sub
 

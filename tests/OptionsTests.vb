@@ -90,8 +90,8 @@ Public Class OptionsTests
         ClickOn([Get](Function() Options.NotesBG), DialogResult.OK)
         Assert.Equal(Color.Red.ToArgb, Settings.ColNotesTextBoxBG.ToArgb)
         ClickOn([Get](Function() Options.NotesBG), DialogResult.Cancel)
-        Assert.Equal(SystemColors.Control, Settings.ColNotesTextBoxBG)
-        Assert.Equal(SystemColors.Control, [Get](Function() Options.NotesBG.BackColor))
+        Assert.Equal(Color.Red.ToArgb, Settings.ColNotesTextBoxBG.ToArgb)
+        Assert.Equal(Color.Red.ToArgb, [Get](Function() Options.NotesBG.BackColor.ToArgb))
 
         Dim font = Settings.FontTextBox
         ClickOn([Get](Function() Options.TextBoxFont), DialogResult.Cancel)
@@ -108,6 +108,7 @@ Public Class OptionsTests
         Assert.Equal(Color.Black, Settings.ColMainBG)
         Assert.Equal(Color.Black, [Get](Function() Options.ColMainBG.BackColor))
         Assert.Equal(Color.FromArgb(255, 0, 0, 51), [Get](Function() Program.NotesRTB.BackColor))
+        Assert.Equal(Settings.ColTSPanelBG, [Get](Function() Options.SettsTV.BackColor))
         Run(Sub() Options.DefaultThemeBT.PerformClick())
         Assert.Equal(SystemColors.Control, [Get](Function() Program.NotesRTB.BackColor))
         Settings.ColNotesTextBoxBG = Color.Green

@@ -161,11 +161,26 @@ Public Class ToolbarTests
                 mover.MoveBT.PerformClick()
             End Sub)
         Assert.Equal(40, NavAt().X)
+        Run(Sub()
+                mover.XTextBox.Text = ""
+                mover.MoveBT.PerformClick()
+            End Sub)
+        Assert.Equal(0, NavAt().X)
+        MoveNav(40, 0)
         Run(Sub() mover.Button2.PerformClick())
         Assert.Equal(0, NavAt().X)
         MoveNav(40, 0)
         Run(Sub() mover.Button1.PerformClick())
         Assert.True([Get](Function() Program.GetAllControls(Program).OfType(Of ToolStrip).Any(Function(t) t.Location = Point.Empty)))
+        ' Afterwards the strips' panels lay out again (Mono's ToolStripPanel raises no Layout).
+        Dim laidOut As New List(Of String)
+        Run(Sub()
+                For Each panel As Control In {Program.LHSTopPN, Program.TopTLP}
+                    AddHandler panel.Layout, Sub(sender, e) laidOut.Add(sender.Name)
+                    panel.PerformLayout()
+                Next
+            End Sub)
+        Assert.Equal({"LHSTopPN", "TopTLP"}, laidOut)
     End Sub
 
     ''' <summary>The first tip is drawn at random: a few starts show more than one of them.</summary>
