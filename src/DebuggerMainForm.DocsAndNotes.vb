@@ -71,11 +71,11 @@ Partial Public Class DebuggerMainForm
         DocsViewer.ZoomOut()
     End Sub
 
-    Private Sub VHDTB_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DocsViewer.PageChanged
+    Private Sub DocsViewer_PageChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DocsViewer.PageChanged
         DocsCurrent.Text = DocsViewer.CurrentPage
     End Sub
 
-    Private Sub DocsCurrent_TextChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DocsCurrent.KeyPress
+    Private Sub DocsCurrent_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DocsCurrent.KeyPress
         ' Only backspace (8), Enter (13) and the digits 0 to 9 get through; every other key is
         ' swallowed.
         If Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 13 AndAlso (Asc(e.KeyChar) < DigitZeroCode Or Asc(e.KeyChar) > DigitNineCode) Then
@@ -166,10 +166,10 @@ Partial Public Class DebuggerMainForm
 
     Private Sub ResizeDocsFaveCB()
         Dim maxwidth As Integer = 0
-        For Each favedir As DataRow In MainDb.Tables("DocsFaves").Rows
+        For Each faverow As DataRow In MainDb.Tables("DocsFaves").Rows
             ' Drop-down width is the longest name's length times the font size in points, e.g. 20
             ' characters at 9 pt gives 180 pixels. An empty table keeps the previous width.
-            maxwidth = Math.Max(maxwidth, favedir("Name").Length)
+            maxwidth = Math.Max(maxwidth, faverow("Name").Length)
         Next
         If maxwidth > 0 Then
             DocsFavesCB.DropDownWidth = (maxwidth) * CInt(DocsFavesCB.Font.SizeInPoints)
@@ -187,7 +187,7 @@ Partial Public Class DebuggerMainForm
 
 #Region "Notes Handling"
 
-    Private Sub ToolStripButton72_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveNotesBT.Click
+    Private Sub SaveNotesBT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveNotesBT.Click
         With Me.SFD
             .Title = "Choose where to save the file to"
             .FileName = ""
@@ -204,7 +204,7 @@ Partial Public Class DebuggerMainForm
 
     End Sub
 
-    Private Sub ToolStripButton73_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoadNotesBT.Click
+    Private Sub LoadNotesBT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoadNotesBT.Click
         With OFD
             .FileName = ""
             .Title = "Choose notes file to load"
@@ -225,7 +225,7 @@ Partial Public Class DebuggerMainForm
     ''' Inserting "[x]" leaves the caret just after it, so selecting back three characters covers
     ''' exactly the marker. BookmarkNextBT searches for this same text.
     ''' </summary>
-    Private Sub ToolStripButton74_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BookmarkBT.Click
+    Private Sub BookmarkBT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BookmarkBT.Click
         ' write bookmark text 
         NotesRTB.SelectedText = "[x]"
 
@@ -242,13 +242,13 @@ Partial Public Class DebuggerMainForm
 
     End Sub
 
-    Private Sub ToolStripButton75_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DrawLineBT.Click
+    Private Sub DrawLineBT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DrawLineBT.Click
         ' write line text 
         NotesRTB.SelectedText = "===========================================" & vbCr
 
     End Sub
 
-    Private Sub ToolStripButton76_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HighlightBT.Click
+    Private Sub HighlightBT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HighlightBT.Click
         ' Highlighting toggles on the selection's foreground colour. SelectionColor is Color.Empty
         ' when the selection mixes colours, and that case resets to normal. Any colour not listed
         ' is left unchanged.

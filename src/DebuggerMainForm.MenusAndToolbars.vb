@@ -189,7 +189,7 @@ Partial Public Class DebuggerMainForm
         RefreshC64DebugWnd(False)
     End Sub
 
-    Private Sub ToolStripDropDownButton1_Click(sender As Object, e As EventArgs) Handles StatusDebug.Click
+    Private Sub StatusDebug_Click(sender As Object, e As EventArgs) Handles StatusDebug.Click
         ToolStripMove.Show()
     End Sub
 
@@ -201,7 +201,7 @@ Partial Public Class DebuggerMainForm
 
 #Region "Form Toolstrip Utility Methods"
 
-    Private Sub LHSTabControl_TabIndexChanged(sender As Object, e As EventArgs) Handles LHSTabControl.SelectedIndexChanged
+    Private Sub LHSTabControl_SelectedIndexChanged(sender As Object, e As EventArgs) Handles LHSTabControl.SelectedIndexChanged
 
         If LHSTabControl.SelectedTab.Name = "Notes" Then
             ChangeSidebarNavPanel(NotesTS)
@@ -520,7 +520,7 @@ Partial Public Class DebuggerMainForm
 
 #End Region
 
-    Private Sub ToolStripButton67_Click(sender As Object, e As EventArgs) Handles HelpNextBT.Click
+    Private Sub HelpNextBT_Click(sender As Object, e As EventArgs) Handles HelpNextBT.Click
         ' Wraps from the last entry to the first. With 4 entries, Next from 3 goes to 0. VHDList
         ' must not be empty.
         If VHDCurrent < VHDList.Count - 1 Then
@@ -531,7 +531,7 @@ Partial Public Class DebuggerMainForm
         VHDTB.Text = VHDList(VHDCurrent)
     End Sub
 
-    Private Sub ToolStripButton69_Click(sender As Object, e As EventArgs) Handles HelpBackBT.Click
+    Private Sub HelpBackBT_Click(sender As Object, e As EventArgs) Handles HelpBackBT.Click
         ' Wraps the other way: Back from 0 with 4 entries goes to 3.
         If VHDCurrent > 0 Then
             VHDCurrent -= 1

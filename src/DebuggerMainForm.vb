@@ -671,7 +671,7 @@ Partial Public Class DebuggerMainForm
         End If
 
     End Sub
-    Private Sub c64debuggerform_ResizeBegin(sender As Object, e As EventArgs) Handles Me.ResizeBegin
+    Private Sub DebuggerMainForm_ResizeBegin(sender As Object, e As EventArgs) Handles Me.ResizeBegin
 
         If Not My.Settings.SuppressC64dAtStartup AndAlso C64DLaunched Then
             ' The debugger stays hidden for the whole drag and is maximised again in ResizeEnd.
@@ -679,7 +679,7 @@ Partial Public Class DebuggerMainForm
         End If
 
     End Sub
-    Private Sub c64debuggerform_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub DebuggerMainForm_Resize(sender As Object, e As EventArgs) Handles Me.Resize
 
         ' Only a change of WindowState (maximise, minimise or restore) is handled here. Drag
         ' resizes go through ResizeBegin and ResizeEnd instead.
@@ -691,7 +691,7 @@ Partial Public Class DebuggerMainForm
         End If
 
     End Sub
-    Private Sub c64debuggerform_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
+    Private Sub DebuggerMainForm_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
 
         'save settings on form resize
         RefreshC64DebugWnd()

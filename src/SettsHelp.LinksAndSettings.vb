@@ -105,12 +105,12 @@ Partial Public Class SettsHelp
         My.Settings.KeyDownWait = sender.value
     End Sub
 
-    Private Sub NumericUpDown2_ValueChanged(sender As Object, e As EventArgs) Handles SetParentNum.ValueChanged
+    Private Sub SetParentNum_ValueChanged(sender As Object, e As EventArgs) Handles SetParentNum.ValueChanged
         If FormNotShown Then Exit Sub
         My.Settings.SetParentWait = sender.value
     End Sub
 
-    Private Sub NumericUpDown3_ValueChanged(sender As Object, e As EventArgs) Handles ShowWindowNum.ValueChanged
+    Private Sub ShowWindowNum_ValueChanged(sender As Object, e As EventArgs) Handles ShowWindowNum.ValueChanged
         If FormNotShown Then Exit Sub
         My.Settings.ShowWindowWait = sender.value
     End Sub

@@ -60,17 +60,17 @@ Partial Public Class SettsHelp
             ' Only the columns defined on the grid are shown; table fields without a matching
             ' column are never added.
             .AutoGenerateColumns = False
-            For Each DGVcell As DataGridViewColumn In .Columns
-                If SortOrder.Contains(DGVcell.Name) Then
-                    DGVcell.DisplayIndex = SortOrder.IndexOf(DGVcell.Name)
+            For Each DGVcolumn As DataGridViewColumn In .Columns
+                If SortOrder.Contains(DGVcolumn.Name) Then
+                    DGVcolumn.DisplayIndex = SortOrder.IndexOf(DGVcolumn.Name)
                 End If
 
-                If HiddenFields.Contains(DGVcell.Name) Then
-                    DGVcell.Visible = False
+                If HiddenFields.Contains(DGVcolumn.Name) Then
+                    DGVcolumn.Visible = False
                 End If
 
-                If DisabledFields.Contains(DGVcell.Name) Then
-                    DGVcell.ReadOnly = True
+                If DisabledFields.Contains(DGVcolumn.Name) Then
+                    DGVcolumn.ReadOnly = True
                 End If
             Next
         End With
@@ -206,7 +206,7 @@ Partial Public Class SettsHelp
     Private Sub ColPanelBG_Click(sender As Object, e As EventArgs) Handles ColPanelBG.Click
         My.Settings.ColPanleBG = GetColorChangeControl(sender)
     End Sub
-    Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles ColMainTextFG.Click
+    Private Sub ColMainTextFG_Click(sender As Object, e As EventArgs) Handles ColMainTextFG.Click
         My.Settings.ColMainTextFG = GetColorChangeControl(sender)
     End Sub
     Private Sub ColMainBG_Click(sender As Object, e As EventArgs) Handles ColMainBG.Click
@@ -237,7 +237,7 @@ Partial Public Class SettsHelp
         End If
     End Sub
 
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles NotesBG.Click
+    Private Sub NotesBG_Click(sender As Object, e As EventArgs) Handles NotesBG.Click
         My.Settings.ColNotesTextBoxBG = GetColorChangeControl(sender)
     End Sub
 
@@ -295,7 +295,7 @@ Partial Public Class SettsHelp
 
     End Sub
 
-    Private Sub ToolsDGV_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles ToolsDGV.CellClick
+    Private Sub ToolsDGV_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles ToolsDGV.CellClick
 
         If e.ColumnIndex >= 0 AndAlso e.RowIndex >= 0 Then
             If ToolsDGV.Columns(e.ColumnIndex).HeaderText = "..." Then
@@ -349,7 +349,7 @@ Partial Public Class SettsHelp
 
     End Sub
 
-    Private Sub ToolsDGV_CellContentClick_1(sender As Object, e As DataGridViewCellEventArgs) Handles ToolsDGV.CellContentClick
+    Private Sub ToolsDGV_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles ToolsDGV.CellContentClick
 
     End Sub
 
