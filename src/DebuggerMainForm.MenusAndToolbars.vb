@@ -20,11 +20,11 @@ Partial Public Class DebuggerMainForm
         DocsFavesCB.BackColor = My.Settings.ToolStripBGColor
         DocsFavesCB.ForeColor = My.Settings.ColMainTextFG
 
-        Dim allcontrols As New List(Of Control)
+        Dim allcontrols As List(Of Control)
 
 
         For Each FormItem As Form In Me.ProjForms
-            allcontrols = GetAllControls(FormItem).OfType(Of Control).ToList()
+            allcontrols = GetAllControls(FormItem).ToList()
             FormItem.ForeColor = My.Settings.ColMainTextFG
             FormItem.BackColor = My.Settings.ColMainBG
             For Each ctrl As Control In allcontrols
@@ -41,11 +41,10 @@ Partial Public Class DebuggerMainForm
                             If Item.GetType Is GetType(ToolStripComboBox) Then
                                 Item.BackColor = My.Settings.ToolStripBGColor
                                 Item.ForeColor = My.Settings.ColMainTextFG
-                                CType(Item, ToolStripComboBox).ForeColor = Color.Green
+                                Item.ForeColor = Color.Green
                             End If
 
-                            Dim x = Item.GetType
-                            If x Is GetType(ToolStripSeparator) Then
+                            If Item.GetType Is GetType(ToolStripSeparator) Then
 
                             End If
 
@@ -106,8 +105,7 @@ Partial Public Class DebuggerMainForm
 
     Public Sub UpdateIcons()
         'change icon size in toolstrips
-        Dim allcontrols As New List(Of ToolStrip)
-        allcontrols = GetAllControls(Me).OfType(Of ToolStrip).ToList()
+        Dim allcontrols As List(Of ToolStrip) = GetAllControls(Me).OfType(Of ToolStrip).ToList()
         For Each ctrl As ToolStrip In allcontrols
             'change icon size
             ctrl.ImageScalingSize = New Size(My.Settings.ToolStripImgScalingSize, My.Settings.ToolStripImgScalingSize)
@@ -239,7 +237,7 @@ Partial Public Class DebuggerMainForm
         ' or the cast fails. The exact-type test leaves derived strips such as MenuStrip visible.
         For Each Item As ToolStrip In LHSTopPN.Controls
             If Item.GetType Is GetType(System.Windows.Forms.ToolStrip) Then
-                CType(Item, ToolStrip).Visible = False
+                Item.Visible = False
             End If
         Next
         ' The loop above hid every plain strip, so the chosen one and the docs ops strip must be

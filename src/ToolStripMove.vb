@@ -53,7 +53,7 @@ Public Class ToolStripMove
                         End If
                     Next
                 End If
-                lastParentName = ct.Name.ToString
+                lastParentName = ct.Name
                 lastParentLocation = ct.Parent.Location.ToString
             Else
                 ' Each toolstrip after the first in a group goes to 0,0. The first one is moved
