@@ -1,4 +1,4 @@
-''' <summary>J3 debugger views, J4 window, J5 sidebar tabs and J7 tools.</summary>
+''' <summary>Debugger views, the window, sidebar tabs and tools.</summary>
 <Collection("Program")>
 Public Class DebuggerTests
     Implements IDisposable

@@ -1,4 +1,4 @@
-''' <summary>J8 Docs tab: the document viewer and its favourites.</summary>
+''' <summary>Docs tab: the document viewer and its favourites.</summary>
 <Collection("Program")>
 Public Class DocsTests
     Implements IDisposable

@@ -1,4 +1,4 @@
-''' <summary>J12 the options window and J13 the help window (SettsHelp).</summary>
+''' <summary>The options window and the help window (SettsHelp).</summary>
 <Collection("Program")>
 Public Class OptionsTests
     Implements IDisposable

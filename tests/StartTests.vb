@@ -1,4 +1,4 @@
-''' <summary>J1 start and J2 close: what the program does when it starts and keeps when it closes.</summary>
+''' <summary>What the program does when it starts and keeps when it closes.</summary>
 <Collection("Program")>
 Public Class StartTests
     Implements IDisposable

@@ -1,4 +1,4 @@
-''' <summary>J6 notes, J9 layouts and the debug tools, J10 tips, J11 indicators.</summary>
+''' <summary>Notes, layouts, the debug tools, tips and indicators.</summary>
 <Collection("Program")>
 Public Class ToolbarTests
     Implements IDisposable

@@ -1,4 +1,4 @@
-''' <summary>J14 check for updates, against the update server that stubs/UpdateServer/serve.sh runs.</summary>
+''' <summary>Check for updates, against the update server that stubs/UpdateServer/serve.sh runs.</summary>
 <Collection("Program")>
 Public Class UpdateTests
     Implements IDisposable
