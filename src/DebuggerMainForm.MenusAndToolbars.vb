@@ -20,11 +20,8 @@ Partial Public Class DebuggerMainForm
         DocsFavesCB.BackColor = My.Settings.ToolStripBGColor
         DocsFavesCB.ForeColor = My.Settings.ColMainTextFG
 
-        Dim allcontrols As List(Of Control)
-
-
         For Each FormItem As Form In Me.ProjForms
-            allcontrols = GetAllControls(FormItem).ToList()
+            Dim allcontrols As List(Of Control) = GetAllControls(FormItem).ToList()
             FormItem.ForeColor = My.Settings.ColMainTextFG
             FormItem.BackColor = My.Settings.ColMainBG
             For Each ctrl As Control In allcontrols
@@ -183,8 +180,7 @@ Partial Public Class DebuggerMainForm
 
     Private Sub ToolStripButton63_Click(sender As Object, e As EventArgs) Handles ToolStripButton63.Click, ShowToolsetToolStripMenuItem.Click
         MainSplitContainer.Panel1Collapsed = Not MainSplitContainer.Panel1Collapsed
-        If Not My.Settings.SuppressC64dAtStartup AndAlso C64DLaunched Then ShowWindow(C64Dproc.MainWindowHandle, 0)
-        RefreshC64DebugWnd(False)
+        RefreshC64DebugWnd(True)
     End Sub
 
     Private Sub StatusDebug_Click(sender As Object, e As EventArgs) Handles StatusDebug.Click
